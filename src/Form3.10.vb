@@ -10,7 +10,7 @@ Partial Public Class Form3
     ''' blocks, not ElseIf, so if more than one were true the last one would win. If none is
     ''' checked, the command keeps its earlier text and the reload repeats the previous query.
     ''' </summary>
-    Private Sub Button12_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.Click
         ' Rows where the chosen column is NULL or empty never satisfy a LIKE prefix test, so they
         ' never appear under any letter.
         If firstbutton.Checked = True Then
@@ -70,7 +70,7 @@ Partial Public Class Form3
     ''' option-to-column mapping or the clear, fill, refresh order has to be made in all three
     ''' handlers.
     ''' </summary>
-    Private Sub Button13_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button13.Click
         If firstbutton.Checked = True Then
             OleDbSelectCommand2.CommandText = "SELECT AttorneyAddress, AttorneyAddress2, AttorneyBarNo, AttorneyCity, AttorneyContact, AttorneyFax, AttorneyName, AttorneyPhone, AttorneyRemark, AttorneyState, AttorneyZip, BankAccountNumber, BankAddress, BankCity, BankName, BankRemark, BankState, BankZip, CoDebtorAddress, CoDebtorCity, CoDebtorDL, CoDebtorFax, CoDebtorFirstName, CoDebtorLastName, CoDebtorPhone, CoDebtorRemarks, CoDebtorSSN, CoDebtorState, CoDebtorZip, Debtor, DebtorAddress, DebtorAssetRemark, DebtorCity, DebtorCompany, DebtorDL, DebtorDOB, DebtorFax, DebtorFirstName, DebtorID, DebtorLastName, DebtorPhone, DebtorRemark, DebtorSSN, DebtorState, DebtorZip, EmployerAddress, EmployerCity, EmployerContact, EmployerFax, EmployerName, EmployerPhone, EmployerRemark, EmployerState, EmployerZip, FirmAddress1, FirmAddress2, FirmCity, FirmPhone, FirmState, FirmZip FROM tblDebtor WHERE (DebtorFirstName LIKE 'j%')"
             OleDbSelectCommand2.Connection = OleDbConnection1
@@ -111,7 +111,7 @@ Partial Public Class Form3
     ''' Same as Button12_Click with the prefix k, and kept in step with the other two handlers in
     ''' the same way.
     ''' </summary>
-    Private Sub Button14_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button14.Click
         If firstbutton.Checked = True Then
             OleDbSelectCommand2.CommandText = "SELECT AttorneyAddress, AttorneyAddress2, AttorneyBarNo, AttorneyCity, AttorneyContact, AttorneyFax, AttorneyName, AttorneyPhone, AttorneyRemark, AttorneyState, AttorneyZip, BankAccountNumber, BankAddress, BankCity, BankName, BankRemark, BankState, BankZip, CoDebtorAddress, CoDebtorCity, CoDebtorDL, CoDebtorFax, CoDebtorFirstName, CoDebtorLastName, CoDebtorPhone, CoDebtorRemarks, CoDebtorSSN, CoDebtorState, CoDebtorZip, Debtor, DebtorAddress, DebtorAssetRemark, DebtorCity, DebtorCompany, DebtorDL, DebtorDOB, DebtorFax, DebtorFirstName, DebtorID, DebtorLastName, DebtorPhone, DebtorRemark, DebtorSSN, DebtorState, DebtorZip, EmployerAddress, EmployerCity, EmployerContact, EmployerFax, EmployerName, EmployerPhone, EmployerRemark, EmployerState, EmployerZip, FirmAddress1, FirmAddress2, FirmCity, FirmPhone, FirmState, FirmZip FROM tblDebtor WHERE (DebtorFirstName LIKE 'k%')"
             OleDbSelectCommand2.Connection = OleDbConnection1

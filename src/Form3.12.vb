@@ -10,7 +10,7 @@ Partial Public Class Form3
     ''' radio button, then reloads the dataset with only the matching debtors. Button19_Click and
     ''' Button20_Click follow the same pattern for P and Q, and only the letter inside LIKE changes.
     ''' </summary>
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
 
 
         ' The six checks are separate If blocks, not ElseIf. If more than one radio button were
@@ -88,7 +88,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Handler for the letter P. It works the same way as Button18_Click.
     ''' </summary>
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
 
 
         If firstbutton.Checked = True Then
@@ -157,7 +157,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Handler for the letter Q. It works the same way as the O and P handlers.
     ''' </summary>
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
 
 
         ' These are independent If blocks, so with no radio button checked, the previous

@@ -11,7 +11,7 @@ Partial Public Class Form3
 	''' would set the query. If none is checked, CommandText keeps whatever it held before, and that
 	''' query runs again.
 	''' </summary>
-	Private Sub Button21_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub Button21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button21.Click
 		' Each block resets CommandText with = and then appends with &=, so no text from an
 		' earlier query survives. Every fragment ends in a space or a comma and space to keep
 		' adjacent words apart. For example, "FROM tblDebtor " followed by "WHERE" would otherwise
@@ -158,7 +158,7 @@ Partial Public Class Form3
 	''' differs, and the rules on checked options, the reused command text and NULL fields are the
 	''' same.
 	''' </summary>
-	Private Sub Button22_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub Button22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button22.Click
 		' The order of these blocks matches the r and t handlers, so an option has the same
 		' precedence whichever letter is chosen.
 		If firstbutton.Checked = True Then
@@ -289,7 +289,7 @@ Partial Public Class Form3
 	''' The same search as Button21_Click with the prefix t. Only the letter in each WHERE clause
 	''' differs.
 	''' </summary>
-	Private Sub Button23_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub Button23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button23.Click
 		' As in the other two handlers, a later checked block overwrites the query set by an
 		' earlier one.
 		If firstbutton.Checked = True Then

@@ -383,7 +383,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
 
         If (MessageBox.Show("Do you want to save the changes and exit Contact MAX?", _
@@ -406,42 +406,42 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         Dim pass1 As New Form2
         pass1.ShowDialog()
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         Dim pass As New Form1
         pass.ShowDialog()
 
     End Sub
 
-    Private Sub firstbutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub firstbutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles firstbutton.CheckedChanged
         lblDebtorID.Text = "Search Configuration: First Name"
 
     End Sub
 
-    Private Sub lastbutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lastbutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lastbutton.CheckedChanged
         lblDebtorID.Text = "Search Configuration: Last Name"
     End Sub
 
-    Private Sub emailbutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub emailbutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles emailbutton.CheckedChanged
         lblDebtorID.Text = "Search Configuration: Email Address"
     End Sub
 
-    Private Sub companybutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub companybutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles companybutton.CheckedChanged
         lblDebtorID.Text = "Search Configuration: Company"
     End Sub
 
-    Private Sub citybutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub citybutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles citybutton.CheckedChanged
         lblDebtorID.Text = "Search Configuration: City"
     End Sub
 
-    Private Sub statebutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub statebutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles statebutton.CheckedChanged
         lblDebtorID.Text = "Search Configuration: State"
     End Sub
 
@@ -450,7 +450,7 @@ Partial Public Class Form3
     ''' exclusive, so at most one branch sets the command. If none is checked, the command keeps its
     ''' previous text.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If firstbutton.Checked Then
             OleDbSelectCommand2.CommandText = "SELECT AttorneyAddress, AttorneyAddress2, AttorneyBarNo, AttorneyCity, AttorneyContact, AttorneyFax, AttorneyName, AttorneyPhone, AttorneyRemark, AttorneyState, AttorneyZip, BankAccountNumber, BankAddress, BankCity, BankName, BankRemark, BankState, BankZip, CoDebtorAddress, CoDebtorCity, CoDebtorDL, CoDebtorFax, CoDebtorFirstName, CoDebtorLastName, CoDebtorPhone, CoDebtorRemarks, CoDebtorSSN, CoDebtorState, CoDebtorZip, Debtor, DebtorAddress, DebtorAssetRemark, DebtorCity, DebtorCompany, DebtorDL, DebtorDOB, DebtorFax, DebtorFirstName, DebtorID, DebtorLastName, DebtorPhone, DebtorRemark, DebtorSSN, DebtorState, DebtorZip, EmployerAddress, EmployerCity, EmployerContact, EmployerFax, EmployerName, EmployerPhone, EmployerRemark, EmployerState, EmployerZip, FirmAddress1, FirmAddress2, FirmCity, FirmPhone, FirmState, FirmZip FROM tblDebtor WHERE (DebtorFirstName LIKE 'a%')"
             OleDbSelectCommand2.Connection = OleDbConnection1
@@ -487,7 +487,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same as the "a" filter, but matches values starting with "b".
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If firstbutton.Checked Then
             OleDbSelectCommand2.CommandText = "SELECT AttorneyAddress, AttorneyAddress2, AttorneyBarNo, AttorneyCity, AttorneyContact, AttorneyFax, AttorneyName, AttorneyPhone, AttorneyRemark, AttorneyState, AttorneyZip, BankAccountNumber, BankAddress, BankCity, BankName, BankRemark, BankState, BankZip, CoDebtorAddress, CoDebtorCity, CoDebtorDL, CoDebtorFax, CoDebtorFirstName, CoDebtorLastName, CoDebtorPhone, CoDebtorRemarks, CoDebtorSSN, CoDebtorState, CoDebtorZip, Debtor, DebtorAddress, DebtorAssetRemark, DebtorCity, DebtorCompany, DebtorDL, DebtorDOB, DebtorFax, DebtorFirstName, DebtorID, DebtorLastName, DebtorPhone, DebtorRemark, DebtorSSN, DebtorState, DebtorZip, EmployerAddress, EmployerCity, EmployerContact, EmployerFax, EmployerName, EmployerPhone, EmployerRemark, EmployerState, EmployerZip, FirmAddress1, FirmAddress2, FirmCity, FirmPhone, FirmState, FirmZip FROM tblDebtor WHERE (DebtorFirstName LIKE 'b%')"
             OleDbSelectCommand2.Connection = OleDbConnection1

@@ -12,7 +12,7 @@ Partial Public Class Form3
     ''' If several were checked, the last matching block would win, because each block overwrites
     ''' CommandText.
     ''' </summary>
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         If firstbutton.Checked = True Then
             ' The column list must match the columns that objdatset expects for tblDebtor. It is
             ' repeated in all eighteen statements in this form, so adding or removing a column
@@ -65,10 +65,9 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Same as Button9_Click with the prefix "g". There is no Handles clause, so this runs only if
-    ''' it is wired with AddHandler or called from other code.
+    ''' Same as Button9_Click with the prefix "g".
     ''' </summary>
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         If firstbutton.Checked = True Then
             ' Only the letter inside LIKE differs from the matching statement in Button9_Click and
             ' Button11_Click. Any column change here must be copied to those too.
@@ -114,10 +113,9 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Same as Button9_Click with the prefix "h". There is no Handles clause, so this runs only if
-    ''' it is wired with AddHandler or called from other code.
+    ''' Same as Button9_Click with the prefix "h".
     ''' </summary>
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         If firstbutton.Checked = True Then
             ' Only the letter inside LIKE differs from the other handlers. Keep the column list
             ' identical across all of them.
