@@ -30,6 +30,10 @@ Public Class datset
                     tblDebtor.Columns.Add(name, GetType(String))
             End Select
         Next
+        ' Windows Forms on .NET begins an edit on the current row before a bound control writes to
+        ' it, so that CancelCurrentEdit can drop what was typed; Mono's does not, so the table
+        ' begins the edit itself. On a row already in edit this does nothing.
+        AddHandler tblDebtor.ColumnChanging, Sub(sender, e) e.Row.BeginEdit()
         Me.Tables.Add(tblDebtor)
     End Sub
 End Class

@@ -7,6 +7,8 @@
 Friend Class Desk
     Public ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "contactmax-" & Guid.NewGuid().ToString("N"))
     Public Form As Form3
+    ''' <summary>The dataset that Form3's grid shows, still there when the window is gone.</summary>
+    Public Data As Data.DataSet
     ''' <summary>Each box or window shown over Form3, as "title: message".</summary>
     Public ReadOnly Seen As New List(Of String)
     Private ReadOnly answers As New Queue(Of String)
@@ -82,6 +84,7 @@ Friend Class Desk
             answers.Enqueue(answer)
         Next
         Form = New Form3()
+        Data = CType(CType(Control("DataGrid1"), DataGrid).DataSource, Data.DataSet)
         Form.Show()
         Application.DoEvents()
     End Sub
@@ -103,6 +106,7 @@ Friend Class Desk
         For Each answer As String In answerTexts
             answers.Enqueue(answer)
         Next
+        Control(name).Focus()
         CType(Control(name), Button).PerformClick()
         Application.DoEvents()
         Xunit.Assert.Empty(answers)
