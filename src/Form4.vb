@@ -26,7 +26,17 @@ Public Class Form4
         Me.Text = "Evaluation Over"
     End Sub
 
+    ''' <summary>
+    ''' Ends the program once Form3_Load, which shows this window, has returned: an exit asked for
+    ''' before the main message loop runs is lost, so a timer asks for it from that loop.
+    ''' </summary>
     Private Sub Form4_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
-        Application.Exit()
+        Dim exitTimer As New System.Windows.Forms.Timer()
+        exitTimer.Interval = 1
+        AddHandler exitTimer.Tick, Sub()
+                                       exitTimer.Dispose()
+                                       Application.Exit()
+                                   End Sub
+        exitTimer.Start()
     End Sub
 End Class

@@ -29,8 +29,9 @@ Friend Class Desk
                 End Try
             End Sub)
         worker.SetApartmentState(Threading.ApartmentState.STA)
+        worker.IsBackground = True
         worker.Start()
-        worker.Join()
+        If Not worker.Join(60000) Then failure = New TimeoutException("The program has not ended.")
         IO.Directory.SetCurrentDirectory(IO.Path.GetTempPath())
         IO.Directory.Delete(desk.Folder, True)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
@@ -89,6 +90,23 @@ Friend Class Desk
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Runs the program as its Main does, until it ends.</summary>
+    Public Sub RunProgram(ByVal ParamArray answerTexts As String())
+        For Each answer As String In answerTexts
+            answers.Enqueue(answer)
+        Next
+        Form3.Main()
+    End Sub
+
+    ''' <summary>Lets the program run until the condition holds, for five seconds at most.</summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim clock As Stopwatch = Stopwatch.StartNew()
+        While Not condition() AndAlso clock.ElapsedMilliseconds < 5000
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
     Public Function Control(ByVal name As String) As Control
         Return Form.Controls.Find(name, True)(0)
     End Function
@@ -136,6 +154,10 @@ Friend Class Desk
 
     ''' <summary>Answers the window that is open over Form3, if any, with the next answer.</summary>
     Private Sub watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles watcher.Tick
+        If Form Is Nothing Then
+            Form = Application.OpenForms.OfType(Of Form3)().FirstOrDefault()
+            If Form IsNot Nothing Then Data = CType(CType(Control("DataGrid1"), DataGrid).DataSource, Data.DataSet)
+        End If
         For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If window Is Form OrElse Not window.Visible OrElse Not window.Modal Then Continue For
             Dim message As Object = window.GetType().GetProperty("UIAMessage", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(window)

@@ -34,7 +34,7 @@ Public Class EvaluationTests
         Desk.Run(Two, Sub(d)
                           IO.File.WriteAllLines(Marker, {"codetrue"})
                           IO.File.WriteAllLines(Counter, {"1"})
-                          d.Start("Close")
+                          d.RunProgram("Close")
                           Assert.Equal({"Evaluation Over: Form4"}, d.Seen)
                           Assert.Equal(0, d.Data.Tables("tblDebtor").Rows.Count)
                           Assert.True(d.Form.IsDisposed)
