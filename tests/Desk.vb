@@ -88,6 +88,7 @@ Friend Class Desk
         Data = CType(CType(Control("DataGrid1"), DataGrid).DataSource, Data.DataSet)
         Form.Show()
         Application.DoEvents()
+        Xunit.Assert.Empty(answers)
     End Sub
 
     ''' <summary>Runs the program as its Main does, until it ends.</summary>
@@ -96,6 +97,7 @@ Friend Class Desk
             answers.Enqueue(answer)
         Next
         Form3.Main()
+        Xunit.Assert.Empty(answers)
     End Sub
 
     ''' <summary>Lets the program run until the condition holds, for five seconds at most.</summary>
