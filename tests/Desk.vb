@@ -100,15 +100,6 @@ Friend Class Desk
         Xunit.Assert.Empty(answers)
     End Sub
 
-    ''' <summary>Lets the program run until the condition holds, for five seconds at most.</summary>
-    Public Sub WaitFor(ByVal condition As Func(Of Boolean))
-        Dim clock As Stopwatch = Stopwatch.StartNew()
-        While Not condition() AndAlso clock.ElapsedMilliseconds < 5000
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-    End Sub
-
     Public Function Control(ByVal name As String) As Control
         Return Form.Controls.Find(name, True)(0)
     End Function
