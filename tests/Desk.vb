@@ -81,11 +81,8 @@ Friend Class Desk
     ''' <summary>Starts the program's window; the answers go to the boxes its start shows.</summary>
     Public Sub Start(ByVal ParamArray answerTexts As String())
         If Form IsNot Nothing Then Form.Dispose()
-        For Each answer As String In answerTexts
-            answers.Enqueue(answer)
-        Next
-        Form = New Form3()
-        Data = CType(CType(Control("DataGrid1"), DataGrid).DataSource, Data.DataSet)
+        Expect(answerTexts)
+        Watch(New Form3())
         Form.Show()
         Application.DoEvents()
         Xunit.Assert.Empty(answers)
@@ -93,11 +90,20 @@ Friend Class Desk
 
     ''' <summary>Runs the program as its Main does, until it ends.</summary>
     Public Sub RunProgram(ByVal ParamArray answerTexts As String())
+        Expect(answerTexts)
+        Form3.Main()
+        Xunit.Assert.Empty(answers)
+    End Sub
+
+    Private Sub Expect(ByVal answerTexts As String())
         For Each answer As String In answerTexts
             answers.Enqueue(answer)
         Next
-        Form3.Main()
-        Xunit.Assert.Empty(answers)
+    End Sub
+
+    Private Sub Watch(ByVal window As Form3)
+        Form = window
+        Data = CType(CType(Control("DataGrid1"), DataGrid).DataSource, Data.DataSet)
     End Sub
 
     Public Function Control(ByVal name As String) As Control
@@ -114,9 +120,7 @@ Friend Class Desk
     End Sub
 
     Public Sub Click(ByVal name As String, ByVal ParamArray answerTexts As String())
-        For Each answer As String In answerTexts
-            answers.Enqueue(answer)
-        Next
+        Expect(answerTexts)
         Control(name).Focus()
         CType(Control(name), Button).PerformClick()
         Application.DoEvents()
@@ -147,10 +151,7 @@ Friend Class Desk
 
     ''' <summary>Answers the window that is open over Form3, if any, with the next answer.</summary>
     Private Sub watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles watcher.Tick
-        If Form Is Nothing Then
-            Form = Application.OpenForms.OfType(Of Form3)().FirstOrDefault()
-            If Form IsNot Nothing Then Data = CType(CType(Control("DataGrid1"), DataGrid).DataSource, Data.DataSet)
-        End If
+        If Form Is Nothing AndAlso Application.OpenForms.OfType(Of Form3)().Any() Then Watch(Application.OpenForms.OfType(Of Form3)().First())
         For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If window Is Form OrElse Not window.Visible OrElse Not window.Modal Then Continue For
             Dim message As Object = window.GetType().GetProperty("UIAMessage", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(window)
