@@ -139,7 +139,7 @@ Partial Public Class Form3
 		Try
 			LoadDataSet()
 		Catch ex As Exception
-
+			MessageBox.Show(ex.Message)
 		End Try
 		' The display is refreshed after the load attempt whether or not LoadDataSet raised an
 		' exception.

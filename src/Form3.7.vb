@@ -327,11 +327,13 @@ Partial Public Class Form3
 
         Try
 
-            ' Load failures are swallowed. The form then opens with an empty dataset and the label
-            ' reads "0 of  0".
+            ' On a load failure the form shows the error, then opens with an empty dataset and the
+            ' label reads "0 of  0".
             LoadDataSet()
 
         Catch ex2 As Exception
+
+            MessageBox.Show(ex2.Message)
 
         End Try
         objdatset_PositionChanged()
@@ -358,6 +360,8 @@ Partial Public Class Form3
             LoadDataSet()
 
         Catch ex1 As Exception
+
+            MessageBox.Show(ex1.Message)
 
         End Try
         objdatset_PositionChanged()
@@ -391,11 +395,13 @@ Partial Public Class Form3
              DialogResult.Yes) Then
             Try
 
-                ' A failed save is ignored and the application still exits, so any changes that
-                ' did not reach the database are lost.
                 UpdateDataSet()
 
             Catch ex As Exception
+
+                ' A failed save is shown and the window stays open, so the changes are not lost.
+                MessageBox.Show(ex.Message)
+                Return
 
             End Try
             objdatset_PositionChanged()

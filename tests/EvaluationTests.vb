@@ -57,6 +57,19 @@ Public Class EvaluationTests
     End Sub
 
     <Fact>
+    Public Sub SaveAndExitThatCannotSaveShowsWhyAndStaysOpen()
+        Desk.Run(Two, Sub(d)
+                          d.Start("OK")
+                          d.Execute("UPDATE tblDebtor SET DebtorLastName = ? WHERE DebtorID = ?", "Smyth", 1)
+                          d.Type("editDebtorFirstName", "Alicia")
+                          d.Click("Button1", "Yes", "OK")
+                          Assert.Contains("Concurrency violation", d.Seen.Last())
+                          Assert.True(d.Form.Visible)
+                          Assert.Equal("Alicia", d.Text("editDebtorFirstName"))
+                      End Sub)
+    End Sub
+
+    <Fact>
     Public Sub OnlineHelpOpensForm2()
         Desk.Run(Two, Sub(d)
                           d.Start("OK")
