@@ -169,7 +169,7 @@ Partial Class Form3
         Me.OleDbConnection1 = New System.Data.OleDb.OleDbConnection
         Me.OleDbDataAdapter1 = New System.Data.OleDb.OleDbDataAdapter
         Me.objdatset = New datset
-        Me.lblDebtorID = New System.Windows.Forms.Label
+        Me.lblSearchConfiguration = New System.Windows.Forms.Label
         Me.OleDbDataAdapter2 = New System.Data.OleDb.OleDbDataAdapter
         Me.OleDbSelectCommand2 = New System.Data.OleDb.OleDbCommand
         Me.firstbutton = New System.Windows.Forms.RadioButton

@@ -19,7 +19,7 @@ Partial Public Class Form3
     ''' same current row.
     ''' </summary>
     Friend WithEvents objdatset As datset
-    Friend WithEvents lblDebtorID As System.Windows.Forms.Label
+    Friend WithEvents lblSearchConfiguration As System.Windows.Forms.Label
     Friend WithEvents OleDbDataAdapter2 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents firstbutton As System.Windows.Forms.RadioButton
@@ -427,28 +427,28 @@ Partial Public Class Form3
     End Sub
 
     Private Sub firstbutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles firstbutton.CheckedChanged
-        lblDebtorID.Text = "Search Configuration: First Name"
+        lblSearchConfiguration.Text = "Search Configuration: First Name"
 
     End Sub
 
     Private Sub lastbutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lastbutton.CheckedChanged
-        lblDebtorID.Text = "Search Configuration: Last Name"
+        lblSearchConfiguration.Text = "Search Configuration: Last Name"
     End Sub
 
     Private Sub emailbutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles emailbutton.CheckedChanged
-        lblDebtorID.Text = "Search Configuration: Email Address"
+        lblSearchConfiguration.Text = "Search Configuration: Email Address"
     End Sub
 
     Private Sub companybutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles companybutton.CheckedChanged
-        lblDebtorID.Text = "Search Configuration: Company"
+        lblSearchConfiguration.Text = "Search Configuration: Company"
     End Sub
 
     Private Sub citybutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles citybutton.CheckedChanged
-        lblDebtorID.Text = "Search Configuration: City"
+        lblSearchConfiguration.Text = "Search Configuration: City"
     End Sub
 
     Private Sub statebutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles statebutton.CheckedChanged
-        lblDebtorID.Text = "Search Configuration: State"
+        lblSearchConfiguration.Text = "Search Configuration: State"
     End Sub
 
     ''' <summary>

@@ -361,14 +361,14 @@ Partial Public Class Form3
         Me.lblDebtorFirstName.Text = "First Name"
         Me.lblDebtorFirstName.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'lblDebtorID
+        'lblSearchConfiguration
         '
-        Me.lblDebtorID.Location = New System.Drawing.Point(384, 400)
-        Me.lblDebtorID.Name = "lblDebtorID"
-        Me.lblDebtorID.Size = New System.Drawing.Size(288, 23)
-        Me.lblDebtorID.TabIndex = 9
-        Me.lblDebtorID.Text = "Search Configuration: First Name"
-        Me.lblDebtorID.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblSearchConfiguration.Location = New System.Drawing.Point(384, 400)
+        Me.lblSearchConfiguration.Name = "lblSearchConfiguration"
+        Me.lblSearchConfiguration.Size = New System.Drawing.Size(288, 23)
+        Me.lblSearchConfiguration.TabIndex = 9
+        Me.lblSearchConfiguration.Text = "Search Configuration: First Name"
+        Me.lblSearchConfiguration.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblDebtorLastName
         '

@@ -84,7 +84,7 @@ Partial Public Class Form3
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.DataGrid1)
-        Me.Controls.Add(Me.lblDebtorID)
+        Me.Controls.Add(Me.lblSearchConfiguration)
         Me.Controls.Add(Me.editDebtorID)
         Me.Controls.Add(Me.lblFirmAddress2)
         Me.Controls.Add(Me.editFirmAddress2)
