@@ -54,7 +54,7 @@ Partial Public Class Form3
         If (MessageBox.Show("Do you want to delete this contact?", _
                         "Delete Contact Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = _
                         DialogResult.Yes) Then
-            deletefile()
+            deleterecord()
 
         End If
 
@@ -63,7 +63,7 @@ Partial Public Class Form3
     ''' The Count guard keeps RemoveAt from running on an empty list. The row is only marked deleted
     ''' in the dataset and reaches the database on the next UpdateDataSet.
     ''' </summary>
-    Sub deletefile()
+    Sub deleterecord()
 
 
         If Me.BindingContext(objdatset, "tblDebtor").Count > 0 Then
@@ -81,8 +81,8 @@ Partial Public Class Form3
             Me.BindingContext(objdatset, "tblDebtor").EndCurrentEdit()
 
             Me.BindingContext(objdatset, "tblDebtor").AddNew()
-        Catch bubba As Exception
-            MessageBox.Show(bubba.Message)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         ' The label refreshes even when AddNew fails, so the shown count matches the rows actually
         ' in the list.
@@ -97,9 +97,9 @@ Partial Public Class Form3
 
                 UpdateDataSet()
 
-            Catch bubba As Exception
+            Catch ex As Exception
 
-                MessageBox.Show(bubba.Message)
+                MessageBox.Show(ex.Message)
 
             End Try
             ' The label refreshes after both success and failure, because a failed save still
@@ -115,9 +115,9 @@ Partial Public Class Form3
 
             LoadDataSet()
 
-        Catch bubba As Exception
+        Catch ex As Exception
 
-            MessageBox.Show(bubba.Message)
+            MessageBox.Show(ex.Message)
 
         End Try
         objdatset_PositionChanged()
@@ -264,8 +264,8 @@ Partial Public Class Form3
     Private Sub DataGrid1_Navigate(ByVal sender As Object, ByVal ne As System.Windows.Forms.NavigateEventArgs) Handles DataGrid1.Navigate
         Try
             UpdateDataSet()
-        Catch bubba As Exception
-            MessageBox.Show(bubba.Message)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         objdatset_PositionChanged()
     End Sub
@@ -414,15 +414,15 @@ Partial Public Class Form3
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        Dim pass1 As New Form2
-        pass1.ShowDialog()
+        Dim help As New Form2
+        help.ShowDialog()
 
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
-        Dim pass As New Form1
-        pass.ShowDialog()
+        Dim register As New Form1
+        register.ShowDialog()
 
     End Sub
 
