@@ -176,7 +176,7 @@ Partial Public Class Form3
     ''' bound dataset.
     ''' </summary>
     Sub UpdateDataSet()
-        Dim objChangedDatset As New datset
+        Dim objChangedDatset As datset
         ' Pending edits in bound controls are not part of the row until EndCurrentEdit runs.
         ' Without this step GetChanges would miss the record being edited.
         Me.BindingContext(objdatset, "tblDebtor").EndCurrentEdit()
